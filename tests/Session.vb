@@ -99,7 +99,7 @@ Friend Class Session
                     failure = ex
                 Finally
                     timer.Stop()
-                    Form.Dispose()
+                    Form?.Dispose()
                 End Try
             End Sub)
         ui.SetApartmentState(Threading.ApartmentState.STA)
