@@ -76,9 +76,8 @@ Public Class MainTests
     <Fact>
     Public Sub Start_StoredWeaponDatGone_AsksForTheFolder_SavesItAndEnds()
         Using s As New Session()
-            Dim other = Path.Combine(s.Dir, "other")
-            Directory.CreateDirectory(Path.Combine(other, "data"))
-            File.Move(s.Weapons, Path.Combine(other, "data", "weapon.dat"))
+            Dim other = s.OtherGame()
+            File.Delete(s.Weapons)
             s.Folders.Enqueue(other)
             s.Start(Sub(f) Assert.False(f.Visible))
             Assert.Equal({"folder"}, s.Shown)
@@ -133,9 +132,7 @@ Public Class MainTests
     <Fact>
     Public Sub BrowseGameFolder_TakesOneWithWeaponDat_RefusesOneWithout()
         Using s As New Session()
-            Dim other = Path.Combine(s.Dir, "other")
-            Directory.CreateDirectory(Path.Combine(other, "data"))
-            File.Copy(s.Weapons, Path.Combine(other, "data", "weapon.dat"))
+            Dim other = s.OtherGame()
             s.Folders.Enqueue(other)
             s.Folders.Enqueue(s.Dir)
             s.Start(Sub(f)

@@ -71,6 +71,16 @@ Friend Class Session
     End Function
 
     ''' <summary>
+    ''' Makes a second game folder holding a copy of the session's weapon.dat.
+    ''' </summary>
+    Function OtherGame() As String
+        Dim other = Path.Combine(Dir, "other")
+        Directory.CreateDirectory(Path.Combine(other, "data"))
+        File.Copy(Weapons, Path.Combine(other, "data", "weapon.dat"))
+        Return other
+    End Function
+
+    ''' <summary>
     ''' What a save of the unedited Original writes: the same lines under the program's header.
     ''' </summary>
     Function Resaved() As String()
