@@ -153,13 +153,14 @@ Public Class main
 
         'nyelvi sztringek legyűjtése
         If File.Exists("language.txt") Then
+            Dim NewStreamReader As StreamReader = Nothing
             Try
-                Dim NewStreamReader As New StreamReader("language.txt", System.Text.Encoding.Default)
+                NewStreamReader = New StreamReader("language.txt", System.Text.Encoding.Default)
 
                 ' Only the first character of the first line is taken, so the language count is a
-                ' single digit. The count also indexes the nine menu items. A count above 9 or an
-                ' empty first line throws, and the empty Catch below swallows it, leaving the
-                ' designer texts and empty messages in place.
+                ' single digit. The count also indexes the nine menu items. A non-digit or an empty
+                ' first line throws, and the Catch below shows the error, closes the file and
+                ' leaves the designer texts and empty messages in place.
                 Dim ideig As String = NewStreamReader.ReadLine(0)
 
                 nyelvekszama = ideig
@@ -186,7 +187,9 @@ Public Class main
 
 
             Catch
-                'a catch jelenleg felesleges, hiába nem sikerül kiinicializálni a nyelveket, akkor sem tudjuk tőle jobban kibontakoztatni, hisz a file-t normális ember rendesen szokta kezelni
+                'ha nem sikerül kiinicializálni a nyelveket, szólunk, és megyünk tovább a tervezői szövegekkel
+                If NewStreamReader IsNot Nothing Then NewStreamReader.Close()
+                MsgBox("language.txt: " & Err.Description, MsgBoxStyle.Critical)
             End Try
         Else
             Select Case language
@@ -213,11 +216,12 @@ Public Class main
             Application.Exit()
             Exit Sub
         End If
+        Dim sr As StreamReader = Nothing
         Try
             'fájl beolvasása előbbi példa kibővítve
 
             File.SetAttributes(path, CType(0, FileAttributes))
-            Dim sr As New StreamReader(path, System.Text.Encoding.Default)
+            sr = New StreamReader(path, System.Text.Encoding.Default)
 
             'Leszedem az elejét, hogy egyszerűbb legyen
             'Eleje elején kell legyen!
@@ -248,7 +252,8 @@ Public Class main
             While sorszam <= 69
                 itt = sr.ReadLine
                 ' If a data line is missing, ReadLine returns Nothing here and Split throws. The
-                ' Catch below then shows messageboxok(7), leaving the arrays only partly filled.
+                ' Catch below then closes the file and shows messageboxok(7), leaving the arrays
+                ' only partly filled.
                 ilyen = itt.Split(" "c, ControlChars.Tab)
                 If sorszam = ii Then
                     ' This cancels the increment at the bottom of the loop, so a skipped line does
@@ -406,6 +411,7 @@ Public Class main
 
             sr.Close()
         Catch
+            If sr IsNot Nothing Then sr.Close()
             MsgBox(messageboxok(7), MsgBoxStyle.Critical)
         End Try
 
@@ -870,6 +876,7 @@ Public Class main
         messageboxok(5) = file.ReadLine
         messageboxok(6) = file.ReadLine
         messageboxok(7) = file.ReadLine
+        file.Close()
 
         'fontos az alábbi sor
         language = melyiket
