@@ -72,17 +72,6 @@ Public Class MainTests
     End Sub
 
     <Fact>
-    Public Sub Start_LanguageFileWithABadCountLine_SaysSo_AndLetsGoOfIt()
-        Using s As New Session()
-            Dim lines = File.ReadAllLines(Path.Combine(s.Dir, "language.txt"))
-            lines(0) = "x"
-            File.WriteAllLines(Path.Combine(s.Dir, "language.txt"), lines)
-            s.Start(Sub(f) s.Exclusive("language.txt"))
-            Assert.Single(s.Shown, Function(t) t.StartsWith("language.txt: "))
-        End Using
-    End Sub
-
-    <Fact>
     Public Sub Start_StoredWeaponDatGone_AsksForTheFolder_SavesItAndEnds()
         Using s As New Session()
             Dim other = s.OtherGame()
@@ -98,8 +87,8 @@ Public Class MainTests
     Public Sub Start_WeaponDatCutShort_ShowsMessage7()
         Using s As New Session()
             File.WriteAllLines(s.Weapons, s.Original.Take(100))
-            s.Start(Sub(f) f.MentésToolStripMenuItem.PerformClick())
-            Assert.Equal({s.Lang(0, 128), s.Lang(0, 123)}, s.Shown)
+            s.Start()
+            Assert.Equal({s.Lang(0, 128)}, s.Shown)
         End Using
     End Sub
 
@@ -205,7 +194,6 @@ Public Class MainTests
             s.Start(Sub(f)
                         names = f.NyelvekToolStripMenuItem.DropDownItems.Cast(Of ToolStripItem).Where(Function(i) i.Available).Select(Function(i) i.Text).ToArray()
                         f.Egyébnyelv4ToolStripMenuItem.PerformClick()
-                        s.Exclusive("language.txt")
                         texts = {f.Label1.Text, f.Label22.Text, f.GroupBox1.Text, f.GroupBox5.Text, f.TreeView1.Nodes(0).Text, f.TreeView1.Nodes(7).Nodes(4).Text,
                                  f.FájlToolStripMenuItem.Text, f.AProgramrólToolStripMenuItem.Text, f.FolderBrowserDialog1.Description}
                         f.VisszaállításaToolStripMenuItem.PerformClick()

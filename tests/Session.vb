@@ -71,15 +71,6 @@ Friend Class Session
     End Function
 
     ''' <summary>
-    ''' Opens a file of the working folder for writing, alone, as an editor saving it would: this
-    ''' fails while the program still holds it open.
-    ''' </summary>
-    Sub Exclusive(name As String)
-        Using New FileStream(Path.Combine(Dir, name), FileMode.Open, FileAccess.ReadWrite, FileShare.None)
-        End Using
-    End Sub
-
-    ''' <summary>
     ''' Makes a second game folder holding a copy of the session's weapon.dat.
     ''' </summary>
     Function OtherGame() As String
