@@ -711,7 +711,6 @@ Public Class main
     Private Sub languageolvaso(ByVal melyiket As Integer, ByVal kelliras As Boolean)
         Me.Cursor = Cursors.WaitCursor
         Dim file As New StreamReader("language.txt", System.Text.Encoding.Default)
-        Dim csv As String
         Dim i, j As Integer
 
         file.ReadLine()
@@ -719,7 +718,7 @@ Public Class main
 
         For j = 0 To melyiket - 1
             For i = 0 To sorokszama
-                csv = file.ReadLine()
+                file.ReadLine()
             Next
         Next
         file.ReadLine()
