@@ -425,7 +425,7 @@ Public Class main
     ''' </summary>
     Private Sub TreeView1_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect
         Dim i As Integer
-        While TreeView1.SelectedNode.Name <> "Node" & CStr(i)
+        While TreeView1.SelectedNode.Name <> "Node" & i
             i = i + 1
         End While
         ' Node49 to Node67 are group headings and hold no data.
