@@ -1,8 +1,8 @@
 ''' <summary>
-''' One test a job of ../shared/jobs.md, then the load and save rules, each through the real main
-''' form. Sessions start in English (index 0), and the test command runs under the C locale, so a
-''' first start is English too. Help (J12) has no test: Mono's Process.Start opens no document here,
-''' whatever the file, so no test could see it work or break.
+''' One test for each start path and menu command, then the load and save rules, each through the
+''' real main form. Sessions start in English (index 0), and the test command runs under the C
+''' locale, so a first start is English too. Help > Help has no test: Mono's Process.Start opens no
+''' document here, whatever the file, so no test could see it work or break.
 ''' </summary>
 Public Class MainTests
 
